@@ -614,7 +614,7 @@ Partial Public Class Form1
         cmbDimension.SelectedIndex = cmbDimension.Items.IndexOf("1G")
 
         'defualt Rate
-        cmbRate.SelectedIndex = cmbRate.Items.IndexOf("5m")
+        cmbRate.SelectedIndex = 3
         'defualt MeterType
         cmbMeterType.SelectedIndex = 0
         'defualt DateFormat
