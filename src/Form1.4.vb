@@ -439,11 +439,11 @@ Partial Public Class Form1
                 If strValue.Substring(0, 2) = "XX" Then
                     strData = "----------"
                     Select Case language
-                        Case 0 'Uk
+                        Case 0 'Italy
                             ' Entry 13 of each resource array is the prefix for the date label.
-                            lblDate.Text = ResEnglish(13) & strData
-                        Case 1 'Italy
                             lblDate.Text = ResItaliano(13) & strData
+                        Case 1 'Uk
+                            lblDate.Text = ResEnglish(13) & strData
                         Case 2 'Germany
                             lblDate.Text = ResGerman(13) & strData
                     End Select
@@ -453,10 +453,10 @@ Partial Public Class Form1
                     Else
                         strData = strValue
                         Select Case language
-                            Case 0 'Uk
-                                lblDate.Text = ResEnglish(13) & strData
-                            Case 1 'Italy
+                            Case 0 'Italy
                                 lblDate.Text = ResItaliano(13) & strData
+                            Case 1 'Uk
+                                lblDate.Text = ResEnglish(13) & strData
                             Case 2 'Germany
                                 lblDate.Text = ResGerman(13) & strData
                         End Select
