@@ -126,22 +126,12 @@ Public Class Form1Tests
 #End Region
 
 #Region " Channel buttons "
-    <Fact>
-    Public Sub SelectAllTicksEveryChannel()
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub SelectAllAndDeselectAllSetEveryChannel(ByVal selectAll As Boolean)
         Using run As New ProgramRun
             run.Run(Sub(w)
-                        w.btnSelectAll.PerformClick()
-                        Assert.All(Boxes(w), Sub(b) Assert.True(b.Checked))
-                    End Sub)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub DeselectAllClearsEveryChannel()
-        Using run As New ProgramRun
-            run.Run(Sub(w)
-                        w.btnDeselectAll.PerformClick()
-                        Assert.All(Boxes(w), Sub(b) Assert.False(b.Checked))
+                        If selectAll Then w.btnSelectAll.PerformClick() Else w.btnDeselectAll.PerformClick()
+                        Assert.All(Boxes(w), Sub(b) Assert.Equal(selectAll, b.Checked))
                     End Sub)
         End Using
     End Sub

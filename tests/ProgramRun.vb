@@ -1,8 +1,8 @@
 ''' <summary>
-''' Starts the program as its users do, through Form1.Main, on a thread of its own in a fresh
-''' working folder, runs a test's steps on the window once it shows, then closes it. A second
-''' timer answers what the steps open: it closes each message box, keeping its caption, and
-''' accepts the Open dialog with FileToOpen typed in as the file name.
+''' Starts the program as its users do, through Form1.Main, in a fresh working folder, runs a
+''' test's steps on the window once it shows, then closes it. A second timer answers what the
+''' steps open: it closes each message box, keeping its caption, and accepts the Open dialog with
+''' FileToOpen typed in as the file name.
 ''' </summary>
 Friend Class ProgramRun
     Implements IDisposable
@@ -32,9 +32,8 @@ Friend Class ProgramRun
 
     ' Mono's Windows Forms keeps to one thread: every run of the program shares this one.
     Private Shared ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
-    Private Shared ReadOnly UiThread As Threading.Thread = StartUiThread()
 
-    Private Shared Function StartUiThread() As Threading.Thread
+    Shared Sub New()
         Dim ui As New Threading.Thread(Sub()
                                            For Each item As Action In Work.GetConsumingEnumerable()
                                                item()
@@ -43,8 +42,7 @@ Friend Class ProgramRun
         ui.IsBackground = True
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.Start()
-        Return ui
-    End Function
+    End Sub
 
     Public Sub Run(ByVal steps As Action(Of Form1))
         Dim failure As Exception = Nothing
