@@ -280,11 +280,6 @@ Partial Public Class Form1
 
         Dim result As DialogResult = System.Windows.Forms.DialogResult.OK
 
-        ' Resets these before reading, so a file that stops early leaves the date format and
-        ' separator at their first choices.
-        cmbDateFormat.SelectedIndex = 0
-        rbtComma.Checked = True
-
         If Not withDefault Then
             OpenFileDialog1.FileName = ConstFileName
             OpenFileDialog1.DefaultExt = ".dat"
@@ -296,7 +291,12 @@ Partial Public Class Form1
         End If
 
         If result = System.Windows.Forms.DialogResult.OK Then
-            Dim myReadFile As StreamReader
+            ' Resets these before reading, so a file that stops early leaves the date format and
+            ' separator at their first choices.
+            cmbDateFormat.SelectedIndex = 0
+            rbtComma.Checked = True
+
+            Dim myReadFile As StreamReader = Nothing
 
             Try
                 If withDefault Then strFileName = strDataFileName
@@ -432,35 +432,37 @@ Partial Public Class Form1
 #End Region
 
 #Region " Selected Date "
-                strRow = myReadFile.ReadLine()
-                strValue = strRow.Substring(strRow.IndexOf("=") + 2)
-                ' "XX" in the day position means no clock setting was requested, and a row of
-                ' dashes is shown instead of a date.
-                If strValue.Substring(0, 2) = "XX" Then
-                    strData = "----------"
-                    Select Case language
-                        Case 0 'Italy
-                            ' Entry 13 of each resource array is the prefix for the date label.
-                            lblDate.Text = ResItaliano(13) & strData
-                        Case 1 'Uk
-                            lblDate.Text = ResEnglish(13) & strData
-                        Case 2 'Germany
-                            lblDate.Text = ResGerman(13) & strData
-                    End Select
-                Else
-                    If strValue = "" Then
-                        bError = True
-                    Else
-                        strData = strValue
+                If bError = False Then
+                    strRow = myReadFile.ReadLine()
+                    strValue = strRow.Substring(strRow.IndexOf("=") + 2)
+                    ' "XX" in the day position means no clock setting was requested, and a row of
+                    ' dashes is shown instead of a date.
+                    If strValue.Substring(0, 2) = "XX" Then
+                        strData = "----------"
                         Select Case language
                             Case 0 'Italy
+                                ' Entry 13 of each resource array is the prefix for the date label.
                                 lblDate.Text = ResItaliano(13) & strData
                             Case 1 'Uk
                                 lblDate.Text = ResEnglish(13) & strData
                             Case 2 'Germany
                                 lblDate.Text = ResGerman(13) & strData
                         End Select
+                    Else
+                        If strValue = "" Then
+                            bError = True
+                        Else
+                            strData = strValue
+                            Select Case language
+                                Case 0 'Italy
+                                    lblDate.Text = ResItaliano(13) & strData
+                                Case 1 'Uk
+                                    lblDate.Text = ResEnglish(13) & strData
+                                Case 2 'Germany
+                                    lblDate.Text = ResGerman(13) & strData
+                            End Select
 
+                        End If
                     End If
                 End If
 #End Region
@@ -559,6 +561,7 @@ Partial Public Class Form1
                 myReadFile.Close()
 
             Catch myError As Exception
+                If myReadFile IsNot Nothing Then myReadFile.Close()
                 If withDefault Then
                     LoadDefualtValues()
                 Else
@@ -592,12 +595,12 @@ Partial Public Class Form1
         OpenFile(True)
 
         Try
-            Dim readerConfig As StreamReader = New StreamReader("config.ini")
-            ' The line is converted to an Integer. A missing or unreadable file falls to the Catch
-            ' and selects language 1.
-            language = readerConfig.ReadLine
-            changeLanguage()
-            readerConfig.Close()
+            Using readerConfig As StreamReader = New StreamReader("config.ini")
+                ' The line is converted to an Integer. A missing or unreadable file falls to the
+                ' Catch and selects language 1.
+                language = readerConfig.ReadLine
+                changeLanguage()
+            End Using
         Catch ex As Exception
             language = 1
             changeLanguage()

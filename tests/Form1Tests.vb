@@ -20,10 +20,11 @@ Public Class Form1Tests
     End Function
 
 #Region " Start "
+    ''' <summary>A missing file, and a whole one with a card size the list lacks.</summary>
     <Theory, InlineData(False), InlineData(True)>
     Public Sub StartWithoutReadableProfileShowsDefaults(ByVal badProfile As Boolean)
         Using run As New ProgramRun
-            If badProfile Then run.Write("PROFILE.DAT", "Profile = Set", "Dimension = 3G")
+            If badProfile Then run.Write("PROFILE.DAT", Sample.Select(Function(l, i) If(i = 1, "Dimension = 3G", l)).ToArray())
             run.Run(Sub(w)
                         Assert.Equal({"1G", "DD/MM/YY"}, {w.cmbDimension.Text, w.cmbDateFormat.Text})
                         Assert.Equal({0, 3}, {w.cmbMeterType.SelectedIndex, w.cmbRate.SelectedIndex})
@@ -48,11 +49,16 @@ Public Class Form1Tests
 #End Region
 
 #Region " Open "
-    <Fact>
-    Public Sub OpenReadsTheChosenProfile()
+    ''' <summary>Open reads the chosen file; Cancel leaves the profile read at start as it was.</summary>
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub OpenReadsTheChosenProfile(ByVal cancel As Boolean)
         Using run As New ProgramRun
-            run.Write("other.dat", Sample)
-            run.FileToOpen = Path.Combine(run.Folder, "other.dat")
+            If cancel Then
+                run.Write("PROFILE.DAT", Sample)
+            Else
+                run.Write("other.dat", Sample)
+                run.FileToOpen = Path.Combine(run.Folder, "other.dat")
+            End If
             run.Run(Sub(w)
                         w.mnuOpen.PerformClick()
                         Assert.Empty(run.Captions)
@@ -110,13 +116,19 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub SaveOfTheDefaultsReadsBack()
+    ''' <summary>From no files, and from a profile that stops early with a config.ini of no number.</summary>
+    <Theory, InlineData(False), InlineData(True)>
+    Public Sub SaveOfTheDefaultsReadsBack(ByVal afterFailedReads As Boolean)
         Using run As New ProgramRun
+            If afterFailedReads Then
+                run.Write("PROFILE.DAT", Sample.Take(2).ToArray())
+                run.Write("config.ini", "abc")
+            End If
             run.Run(Sub(w)
                         w.mnuSave.PerformClick()
                         Dim saved() As String = run.Read("PROFILE.DAT")
                         Assert.Equal({"Polyphasemeter = yes", "Rate = 5m"}, saved.Skip(3).Take(2))
+                        Assert.Equal({"1"}, run.Read("config.ini"))
                         Assert.StartsWith("SetDateTime = XX.", saved(8))
                         Assert.Equal(3, w.cmbRate.SelectedIndex)
                         Assert.Equal("Date and time: ----------", w.lblDate.Text)

@@ -2,7 +2,7 @@
 ''' Starts the program as its users do, through Form1.Main, in a fresh working folder, runs a
 ''' test's steps on the window once it shows, then closes it. A second timer answers what the
 ''' steps open: it closes each message box, keeping its caption, and accepts the Open dialog with
-''' FileToOpen typed in as the file name.
+''' FileToOpen typed in as the file name, or cancels it where no FileToOpen is given.
 ''' </summary>
 Friend Class ProgramRun
     Implements IDisposable
@@ -87,7 +87,8 @@ Friend Class ProgramRun
                 dialog.Close()
             Else
                 fileName.Text = FileToOpen
-                dialog.BeginInvoke(New Action(AddressOf dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick))
+                Dim answer As String = If(FileToOpen Is Nothing, "Cancel", "Open")
+                dialog.BeginInvoke(New Action(AddressOf dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = answer).PerformClick))
             End If
         Next
     End Sub
