@@ -72,188 +72,195 @@ Partial Public Class Form1
         Dim nP1 As Integer
         Dim nP3 As Integer
 
-        Dim myWriteFile As StreamWriter
-        Dim myWriteConfigFile As StreamWriter
+        Dim myWriteFile As StreamWriter = Nothing
+        Dim myWriteConfigFile As StreamWriter = Nothing
 
         Dim myCheckBox As CheckBox
 
-        myWriteFile = New StreamWriter(strDataFileName)
-        myWriteConfigFile = New StreamWriter("config.ini")
+        Try
+            myWriteFile = New StreamWriter(strDataFileName)
 
-        Dim strRow As String
-        strRow = ""
+            Dim strRow As String
+            strRow = ""
 
-        Dim uDay As String
-        Dim curDate As Date
+            Dim uDay As String
+            Dim curDate As Date
 
-        Dim uMonth As String
-        Dim uYear As String
-        Dim uHour As String
-        Dim uMinute As String
-        Dim uSecond As String
-        curDate = Now
-        uYear = curDate.Year.ToString
-        uMonth = curDate.Month.ToString
-        uDay = curDate.Day.ToString
-        uHour = curDate.Hour.ToString
-        uMinute = curDate.Minute.ToString
-        uSecond = curDate.Second.ToString
+            Dim uMonth As String
+            Dim uYear As String
+            Dim uHour As String
+            Dim uMinute As String
+            Dim uSecond As String
+            curDate = Now
+            uYear = curDate.Year.ToString
+            uMonth = curDate.Month.ToString
+            uDay = curDate.Day.ToString
+            uHour = curDate.Hour.ToString
+            uMinute = curDate.Minute.ToString
+            uSecond = curDate.Second.ToString
 
-        ' Keeps the last two digits of the year, so 2024 becomes "24".
-        If uYear.Length > 2 Then uYear = uYear.Substring(uYear.Length - 2, 2)
-        If uMonth.Length = 1 Then uMonth = "0" & uMonth
-        If uDay.Length = 1 Then uDay = "0" & uDay
-        If uHour.Length = 1 Then uHour = "0" & uHour
-        If uMinute.Length = 1 Then uMinute = "0" & uMinute
-        If uSecond.Length = 1 Then uSecond = "0" & uSecond
+            ' Keeps the last two digits of the year, so 2024 becomes "24".
+            If uYear.Length > 2 Then uYear = uYear.Substring(uYear.Length - 2, 2)
+            If uMonth.Length = 1 Then uMonth = "0" & uMonth
+            If uDay.Length = 1 Then uDay = "0" & uDay
+            If uHour.Length = 1 Then uHour = "0" & uHour
+            If uMinute.Length = 1 Then uMinute = "0" & uMinute
+            If uSecond.Length = 1 Then uSecond = "0" & uSecond
 
 
-        nP1 = 0
-        For Each myCheckBox In pnlSinglePhase.Controls
-            If myCheckBox.Checked = True Then
-                nP1 += 1
-            End If
-        Next
+            nP1 = 0
+            For Each myCheckBox In pnlSinglePhase.Controls
+                If myCheckBox.Checked = True Then
+                    nP1 += 1
+                End If
+            Next
 
-        nP3 = 0
-        For Each myCheckBox In pnlThreePhase.Controls
-            If myCheckBox.Checked = True Then
-                nP3 += 1
-            End If
-        Next
+            nP3 = 0
+            For Each myCheckBox In pnlThreePhase.Controls
+                If myCheckBox.Checked = True Then
+                    nP3 += 1
+                End If
+            Next
 
-        strRow = "Profile = Set"
-        myWriteFile.WriteLine(strRow)
+            strRow = "Profile = Set"
+            myWriteFile.WriteLine(strRow)
 
 #Region " Dimension "
-        'write dimension
-        strRow = "Dimension = " & cmbDimension.Text
-        myWriteFile.WriteLine(strRow)
+            'write dimension
+            strRow = "Dimension = " & cmbDimension.Text
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Meter Type "
 
-        'write Monophasemeter
-        strRow = "Monophasemeter = " & IIf(cmbMeterType.SelectedIndex = 1, "yes", "no")
-        ' Exactly one of these two lines is "yes". The reader depends on that to pick the meter
-        ' type.
-        myWriteFile.WriteLine(strRow)
+            'write Monophasemeter
+            strRow = "Monophasemeter = " & IIf(cmbMeterType.SelectedIndex = 1, "yes", "no")
+            ' Exactly one of these two lines is "yes". The reader depends on that to pick the meter
+            ' type.
+            myWriteFile.WriteLine(strRow)
 
-        'write Polyphasemeter
-        strRow = "Polyphasemeter = " & IIf(cmbMeterType.SelectedIndex = 0, "yes", "no")
-        myWriteFile.WriteLine(strRow)
+            'write Polyphasemeter
+            strRow = "Polyphasemeter = " & IIf(cmbMeterType.SelectedIndex = 0, "yes", "no")
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Rate "
-        'write Rate
-        Select Case cmbRate.SelectedIndex
-            Case 0
-                strRow = "Rate = 30s"
-            Case 1
-                strRow = "Rate = 1m"
-            Case 2
-                strRow = "Rate = 2m"
-            Case 3
-                strRow = "Rate = 5m"
-            Case 4
-                strRow = "Rate = 10m"
-            Case 5
-                strRow = "Rate = 15m"
-            Case 6
-                strRow = "Rate = 30m"
-            Case 7
-                strRow = "Rate = 1h"
-            Case 8
-                strRow = "Rate = 2h"
-            Case 9
-                strRow = "Rate = 3h"
-            Case 10
-                strRow = "Rate = 4h"
-            Case 11
-                strRow = "Rate = 6h"
-            Case 12
-                strRow = "Rate = 8h"
-            Case 13
-                strRow = "Rate = 12h"
-            Case 14
-                strRow = "Rate = 24h"
+            'write Rate
+            Select Case cmbRate.SelectedIndex
+                Case 0
+                    strRow = "Rate = 30s"
+                Case 1
+                    strRow = "Rate = 1m"
+                Case 2
+                    strRow = "Rate = 2m"
+                Case 3
+                    strRow = "Rate = 5m"
+                Case 4
+                    strRow = "Rate = 10m"
+                Case 5
+                    strRow = "Rate = 15m"
+                Case 6
+                    strRow = "Rate = 30m"
+                Case 7
+                    strRow = "Rate = 1h"
+                Case 8
+                    strRow = "Rate = 2h"
+                Case 9
+                    strRow = "Rate = 3h"
+                Case 10
+                    strRow = "Rate = 4h"
+                Case 11
+                    strRow = "Rate = 6h"
+                Case 12
+                    strRow = "Rate = 8h"
+                Case 13
+                    strRow = "Rate = 12h"
+                Case 14
+                    strRow = "Rate = 24h"
 
-        End Select
-        myWriteFile.WriteLine(strRow)
+            End Select
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Date Format "
-        'write cmbDateFormat
-        strRow = "DateFormat = " & cmbDateFormat.Text
-        myWriteFile.WriteLine(strRow)
+            'write cmbDateFormat
+            strRow = "DateFormat = " & cmbDateFormat.Text
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Decimal Separetor "
-        'write Decimal
-        strRow = "Decimal = " & IIf(rbtDot.Checked = True, ".", ",")
-        myWriteFile.WriteLine(strRow)
+            'write Decimal
+            strRow = "Decimal = " & IIf(rbtDot.Checked = True, ".", ",")
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " First Record"
-        'write FirstRecord
-        strRow = "FirstRecord = 01.01.10 00:00:00"
-        ' Fixed value. The reader skips this line without checking it.
-        myWriteFile.WriteLine(strRow)
+            'write FirstRecord
+            strRow = "FirstRecord = 01.01.10 00:00:00"
+            ' Fixed value. The reader skips this line without checking it.
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Date "
-        'write save date
-        strRow = "SetDateTime = " & IIf(chkUpdateDate.Checked = True, uDay, "XX") & "." & uMonth & "." & uYear & Space(1) & uHour & ":" & uMinute & ":" & uSecond
-        myWriteFile.WriteLine(strRow)
+            'write save date
+            strRow = "SetDateTime = " & IIf(chkUpdateDate.Checked = True, uDay, "XX") & "." & uMonth & "." & uYear & Space(1) & uHour & ":" & uMinute & ":" & uSecond
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Summer Time is ever setted"
-        'write SummerTime
-        strRow = "SummerTime = yes"
-        ' Fixed value. The reader skips this line as well.
-        myWriteFile.WriteLine(strRow)
+            'write SummerTime
+            strRow = "SummerTime = yes"
+            ' Fixed value. The reader skips this line as well.
+            myWriteFile.WriteLine(strRow)
 #End Region
 
 #Region " Monophase Number "
-        ' The reader expects this exact layout: the count line, then exactly that many ovs rows,
-        ' then the Polyphase count line.
-        strRow = "Monophase = " & nP1
-        myWriteFile.WriteLine(strRow)
-        '1) Enumerates monophase channels
-        For i = 0 To 126
-            For Each myCheckBox In pnlSinglePhase.Controls
-                If myCheckBox.Tag = i Then
-                    If myCheckBox.Checked = True Then
-                        strRow = "ovs(" & myCheckBox.Tag & ")"
-                        myWriteFile.WriteLine(strRow)
+            ' The reader expects this exact layout: the count line, then exactly that many ovs rows,
+            ' then the Polyphase count line.
+            strRow = "Monophase = " & nP1
+            myWriteFile.WriteLine(strRow)
+            '1) Enumerates monophase channels
+            For i = 0 To 126
+                For Each myCheckBox In pnlSinglePhase.Controls
+                    If myCheckBox.Tag = i Then
+                        If myCheckBox.Checked = True Then
+                            strRow = "ovs(" & myCheckBox.Tag & ")"
+                            myWriteFile.WriteLine(strRow)
+                        End If
                     End If
-                End If
+                Next
             Next
-        Next
 #End Region
 
 #Region " Polyphase Number "
-        'Polyphase =
-        strRow = "Polyphase = " & nP3
-        myWriteFile.WriteLine(strRow)
+            'Polyphase =
+            strRow = "Polyphase = " & nP3
+            myWriteFile.WriteLine(strRow)
 
-        '2) Enumerates the three-phase channels
-        For i = 0 To 126
-            For Each myCheckBox In pnlThreePhase.Controls
-                If myCheckBox.Tag = i Then
-                    If myCheckBox.Checked = True Then
-                        strRow = "ovs(" & myCheckBox.Tag & ")"
-                        myWriteFile.WriteLine(strRow)
+            '2) Enumerates the three-phase channels
+            For i = 0 To 126
+                For Each myCheckBox In pnlThreePhase.Controls
+                    If myCheckBox.Tag = i Then
+                        If myCheckBox.Checked = True Then
+                            strRow = "ovs(" & myCheckBox.Tag & ")"
+                            myWriteFile.WriteLine(strRow)
+                        End If
                     End If
-                End If
+                Next
             Next
-        Next
 #End Region
 
-        myWriteFile.Close()
+            myWriteFile.Close()
 
-        myWriteConfigFile.WriteLine(language)
-        myWriteConfigFile.Close()
+            myWriteConfigFile = New StreamWriter("config.ini")
+            myWriteConfigFile.WriteLine(language)
+            myWriteConfigFile.Close()
+        Catch myError As Exception
+            If myWriteFile IsNot Nothing Then myWriteFile.Close()
+            If myWriteConfigFile IsNot Nothing Then myWriteConfigFile.Close()
+            MsgBox("Error on file writing", MsgBoxStyle.Critical, "Error")
+            Exit Sub
+        End Try
 
         ' The update request applies to one save only. The next save writes "XX" unless the box is
         ' checked again.

@@ -135,6 +135,23 @@ Public Class Form1Tests
                     End Sub)
         End Using
     End Sub
+
+    ''' <summary>With config.ini held open by another program, Save ends in the error box and leaves the profile whole and closed.</summary>
+    <Fact>
+    Public Sub SaveReportsAConfigIniItCannotWrite()
+        Using run As New ProgramRun
+            run.Write("PROFILE.DAT", Sample)
+            Using held As New FileStream(Path.Combine(run.Folder, "config.ini"), FileMode.Create, FileAccess.Write, FileShare.None)
+                run.Run(Sub(w)
+                            w.mnuSave.PerformClick()
+                            Assert.Equal({"Error"}, run.Captions)
+                        End Sub)
+            End Using
+            Dim saved() As String = run.Read("PROFILE.DAT")
+            Assert.Equal(Sample.Take(8), saved.Take(8))
+            Assert.Equal(Sample.Skip(9), saved.Skip(9))
+        End Using
+    End Sub
 #End Region
 
 #Region " Channel buttons "
