@@ -589,12 +589,12 @@ Partial Public Class Form1
 #End Region
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim positionDash As Integer
+        Dim positionBackslash As Integer
 
         ' Keeps the folder of the starting path up to and including the last backslash and puts
         ' PROFILE.DAT in it. For example, "E:\LOG\X.DAT" becomes "E:\LOG\PROFILE.DAT".
-        positionDash = strDataFileName.LastIndexOf("\")
-        strDataPathName = strDataFileName.Substring(0, positionDash + 1)
+        positionBackslash = strDataFileName.LastIndexOf("\")
+        strDataPathName = strDataFileName.Substring(0, positionBackslash + 1)
         strDataFileName = strDataPathName & ConstFileName
 
         ' This runs before config.ini is read, so the date label is built with whatever language
